@@ -1,0 +1,15 @@
+Imports SoltaNix.TeamFoundation.Events
+Imports SoltaNix.TeamFoundation.Events.Handlers
+Imports SoltaNix.TeamFoundation.EventResource
+
+<EventHandler(EventTypes.WorkItemChanged, "events.owner@mail.example"), MailSettings()> _
+Public Class AssignedToHandler
+    Inherits AEventHandler(Of WorkItemChangedEvent)
+
+    Public Overrides Function IsValid(ByVal e As NotifyEventArgs(Of WorkItemChangedEvent)) As Boolean
+    End Function
+
+    Public Overrides Sub Run(ByVal e As NotifyEventArgs(Of WorkItemChangedEvent))
+
+    End Sub
+End Class
