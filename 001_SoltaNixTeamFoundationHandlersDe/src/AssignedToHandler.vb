@@ -7,6 +7,7 @@ Public Class AssignedToHandler
     Inherits AEventHandler(Of WorkItemChangedEvent)
 
     Public Overrides Function IsValid(ByVal e As NotifyEventArgs(Of WorkItemChangedEvent)) As Boolean
+        Return e.Event.ChangedFields.StringFields.Any(Function(f As Field) f.ReferenceName = "System.AssignedTo")
     End Function
 
     Public Overrides Sub Run(ByVal e As NotifyEventArgs(Of WorkItemChangedEvent))

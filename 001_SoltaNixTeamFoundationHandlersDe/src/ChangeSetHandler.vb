@@ -8,6 +8,7 @@ Public Class ChangeSetHandler
     Inherits AEventHandler(Of CheckinEvent)
 
     Public Overrides Function IsValid(ByVal e As NotifyEventArgs(Of CheckinEvent)) As Boolean
+        Return True
     End Function
 
     Public Overrides Sub Run(ByVal e As NotifyEventArgs(Of CheckinEvent))

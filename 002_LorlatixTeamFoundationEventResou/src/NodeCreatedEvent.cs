@@ -1,7 +1,7 @@
 using System;
 using System.Xml.Serialization;
 
-namespace Lorlatix.TeamFoundation.EventResource
+namespace SoltaNix.TeamFoundation.EventResource
 {
     [System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "2.0.50727.42")]
     [System.SerializableAttribute()]

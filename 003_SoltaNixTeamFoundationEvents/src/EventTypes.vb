@@ -1,0 +1,4 @@
+Public Enum EventTypes
+    WorkItemChanged
+    ChangeSet
+End Enum

@@ -1,0 +1,5 @@
+Namespace Handlers
+    Public Class MailSettingsAttribute
+        Inherits Attribute
+    End Class
+End Namespace
